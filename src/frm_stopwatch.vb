@@ -8,16 +8,17 @@ Public Class frm_stopwatch
         stime = Now
         etime = Nothing
         tmr.Start()
-        log("Started at " & stime.ToString("hh:mm:ss:") & stime.Millisecond.ToString("000"))
+        log("Started at " & stime.ToString("HH:mm:ss:") & stime.Millisecond.ToString("000"))
         SetElapsed(lbl_abs, TimeSpan.Zero)
     End Sub
 
     Private Sub btn_stop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_stop.Click
         'stop timer
         etime = Now
+        If stime = Nothing Then stime = etime
         tmr.Stop()
         Dim dtime As TimeSpan = etime.Subtract(stime)
-        log("Stopped at " & etime.ToString("hh:mm:ss:") & etime.Millisecond.ToString("000") & " Delta " & dtime.Hours.ToString("00") & ":" & dtime.Minutes.ToString("00") & ":" & dtime.Seconds.ToString("00") & ":" & dtime.Milliseconds.ToString("000"))
+        log("Stopped at " & etime.ToString("HH:mm:ss:") & etime.Millisecond.ToString("000") & " Delta " & dtime.Hours.ToString("00") & ":" & dtime.Minutes.ToString("00") & ":" & dtime.Seconds.ToString("00") & ":" & dtime.Milliseconds.ToString("000"))
         ' This delta is measured at the click, while the running label keeps its last 10 ms tick.
         SetElapsed(lbl_abs, etime.Subtract(stime))
     End Sub
